@@ -43,7 +43,7 @@ Public Class Deutsch
 
         ' These entries hold link targets rather than display texts, under the same lookup.
         add("contact", "http://hp.maxmuster.example/de/kontakt.aspx?show=kontaktform")
-        add("projektpage", "")
+        add("projektpage", "http://hp.maxmuster.example/de/projekte/getmykeysback.aspx")
         add("homepage", "http://hp.maxmuster.example/de")
 
 

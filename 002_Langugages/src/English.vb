@@ -42,7 +42,7 @@ Public Class English
 
         ' These entries are link targets, not display texts.
         add("contact", "http://hp.maxmuster.example/en/kontakt.aspx?show=kontaktform")
-        add("projektpage", "")
+        add("projektpage", "http://hp.maxmuster.example/en/projekte/getmykeysback.aspx")
         add("homepage", "http://hp.maxmuster.example/en")
 
 
