@@ -134,7 +134,7 @@ Public Class MainFormTests
                         Try
                             linkClicked.Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
                         Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is ComponentModel.Win32Exception
-                            'Mono found no program to open the address with; an empty address fails before
+                            'Mono opens no address (see README); an empty one fails earlier, with InvalidOperationException
                         End Try
                     Next
                 End Using
